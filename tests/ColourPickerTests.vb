@@ -46,7 +46,6 @@ Public Class ColourPickerTests
     Sub MovingABarSetsItsBoxAndTheCode()
         Using picker = Shown(Of Form3)()
             Dim onScroll = GetType(ScrollBar).GetMethod("OnScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-            Find(Of HScrollBar)(picker, "HScrollBar3").Value = 200
             onScroll.Invoke(Find(Of HScrollBar)(picker, "HScrollBar3"), {New ScrollEventArgs(ScrollEventType.ThumbPosition, 200)})
             Assert.Equal("200", Find(Of TextBox)(picker, "txtB").Text)
             Assert.Equal("0x0000C8F6", picker.txtColorCode.Text)
