@@ -43,6 +43,19 @@ Public Class ColourPickerTests
     End Sub
 
     <Fact>
+    Sub ANegativeValueRevertsInEveryBox()
+        Using picker = Shown(Of Form3)()
+            For Each name In {"txtR", "txtG", "txtB", "txtA"}
+                Dim box = Find(Of TextBox)(picker, name)
+                box.Text = "5"
+                box.Text = "-5"
+                Assert.Equal("5", box.Text)
+            Next
+            Assert.Equal("0x05050505", picker.txtColorCode.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Sub MovingABarSetsItsBoxAndTheCode()
         Using picker = Shown(Of Form3)()
             Dim onScroll = GetType(ScrollBar).GetMethod("OnScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)

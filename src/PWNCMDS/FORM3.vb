@@ -14,6 +14,7 @@ Public Class Form3
     Private Sub pnlColor_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pnlColor.Paint
         Dim SB As New SolidBrush(pnlColor.BackColor)
         e.Graphics.FillRectangle(SB, New Rectangle(1, 1, 176, 42))
+        SB.Dispose()
     End Sub
 
     ''' <summary>
@@ -99,8 +100,8 @@ Public Class Form3
 
         If Integer.TryParse((Me.txtR.Text), i) = True Then
 
-            ' A value above 255 would exceed the bar's Maximum, so it reverts too.
-            If Integer.Parse(Me.txtR.Text) > 255 Then
+            ' A value above 255 or below 0 is no channel value, so it reverts too.
+            If Integer.Parse(Me.txtR.Text) > 255 OrElse i < 0 Then
 
                 Me.txtR.Text = vct2
 
@@ -144,7 +145,7 @@ Public Class Form3
 
         If Integer.TryParse((Me.txtG.Text), i) = True Then
 
-            If Integer.Parse(Me.txtG.Text) > 255 Then
+            If Integer.Parse(Me.txtG.Text) > 255 OrElse i < 0 Then
 
                 Me.txtG.Text = vct3
 
@@ -186,7 +187,7 @@ Public Class Form3
 
         If Integer.TryParse((Me.txtB.Text), i) = True Then
 
-            If Integer.Parse(Me.txtB.Text) > 255 Then
+            If Integer.Parse(Me.txtB.Text) > 255 OrElse i < 0 Then
 
                 Me.txtB.Text = vct4
 
@@ -228,7 +229,7 @@ Public Class Form3
 
         If Integer.TryParse((Me.txtA.Text), i) = True Then
 
-            If Integer.Parse(Me.txtA.Text) > 255 Then
+            If Integer.Parse(Me.txtA.Text) > 255 OrElse i < 0 Then
 
                 Me.txtA.Text = vct5
 
