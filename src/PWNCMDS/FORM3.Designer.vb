@@ -46,7 +46,7 @@ Partial Class Form3
         'HScrollBar3
         '
         Me.HScrollBar3.Location = New System.Drawing.Point(100, 50)
-        Me.HScrollBar3.Maximum = 255
+        Me.HScrollBar3.Maximum = 264
         Me.HScrollBar3.Name = "HScrollBar3"
         Me.HScrollBar3.Size = New System.Drawing.Size(186, 17)
         Me.HScrollBar3.TabIndex = 3
@@ -55,7 +55,7 @@ Partial Class Form3
         'HScrollBar2
         '
         Me.HScrollBar2.Location = New System.Drawing.Point(3, 33)
-        Me.HScrollBar2.Maximum = 255
+        Me.HScrollBar2.Maximum = 264
         Me.HScrollBar2.Name = "HScrollBar2"
         Me.HScrollBar2.Size = New System.Drawing.Size(186, 17)
         Me.HScrollBar2.TabIndex = 2
@@ -64,7 +64,7 @@ Partial Class Form3
         'HScrollBar1
         '
         Me.HScrollBar1.Location = New System.Drawing.Point(3, 16)
-        Me.HScrollBar1.Maximum = 255
+        Me.HScrollBar1.Maximum = 264
         Me.HScrollBar1.Name = "HScrollBar1"
         Me.HScrollBar1.Size = New System.Drawing.Size(186, 17)
         Me.HScrollBar1.TabIndex = 1
@@ -96,7 +96,7 @@ Partial Class Form3
         'HScrollBar4
         '
         Me.HScrollBar4.Location = New System.Drawing.Point(100, 67)
-        Me.HScrollBar4.Maximum = 255
+        Me.HScrollBar4.Maximum = 264
         Me.HScrollBar4.Name = "HScrollBar4"
         Me.HScrollBar4.Size = New System.Drawing.Size(186, 17)
         Me.HScrollBar4.TabIndex = 4
