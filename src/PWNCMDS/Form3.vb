@@ -4,10 +4,10 @@ Public Class Form3
     ''' These hold the last accepted text of txtR, txtG, txtB and txtA, and are put back when new
     ''' input is rejected.
     ''' </summary>
-    Dim vct2, vct3, vct4, vct5 As String
+    Dim lastR, lastG, lastB, lastA As String
     Dim daIndex As Integer
 
-    Private Sub Form9_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+    Private Sub Form3_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         daIndex = 0
     End Sub
 
@@ -29,14 +29,13 @@ Public Class Form3
         Dim RED, GREEN, BLUE, ALPHA As String
 
         ' The leading zero keeps each channel two digits wide, so the code is always 10 characters
-        ' long. text1 relies on that length and on the fixed offsets 2, 4, 6 and 8.
+        ' long. readColorCode relies on that length and on the fixed offsets 2, 4, 6 and 8.
         If HScrollBar1.Value < 16 Then RED = "0" & HScrollBar1.Value.ToString("X") Else RED = HScrollBar1.Value.ToString("X")
         If HScrollBar2.Value < 16 Then GREEN = "0" & HScrollBar2.Value.ToString("X") Else GREEN = HScrollBar2.Value.ToString("X")
         If HScrollBar3.Value < 16 Then BLUE = "0" & HScrollBar3.Value.ToString("X") Else BLUE = HScrollBar3.Value.ToString("X")
         If HScrollBar4.Value < 16 Then ALPHA = "0" & HScrollBar4.Value.ToString("X") Else ALPHA = HScrollBar4.Value.ToString("X")
 
-        Dim strArray As String() = {"0x", RED, GREEN, BLUE, ALPHA}
-        txtColorCode.Text = String.Concat(strArray)
+        txtColorCode.Text = String.Concat("0x", RED, GREEN, BLUE, ALPHA)
 
     End Sub
 
@@ -44,24 +43,20 @@ Public Class Form3
     ''' Fills the four boxes with decimal values read back from the code. Any other length, or a
     ''' missing "0x", leaves them unchanged. Each assignment raises that box's TextChanged handler.
     ''' </summary>
-    Sub text1()
+    Sub readColorCode()
         If txtColorCode.Text.IndexOf("0x") <> -1 Then
             If txtColorCode.Text.Length = 10 Then
                 Dim redCode, greenCode, blueCode, alphaCode As Integer
                 redCode = Integer.Parse(txtColorCode.Text.Substring(2, 2), Globalization.NumberStyles.HexNumber)
-                Dim hexRed As String = redCode.ToString
                 greenCode = Integer.Parse(txtColorCode.Text.Substring(4, 2), Globalization.NumberStyles.HexNumber)
-                Dim hexGreen As String = greenCode.ToString
                 blueCode = Integer.Parse(txtColorCode.Text.Substring(6, 2), Globalization.NumberStyles.HexNumber)
-                Dim hexBlue As String = blueCode.ToString
                 alphaCode = Integer.Parse(txtColorCode.Text.Substring(8, 2), Globalization.NumberStyles.HexNumber)
-                Dim hexAlpha As String = alphaCode.ToString
 
 
-                txtR.Text = hexRed
-                txtG.Text = hexGreen
-                txtB.Text = hexBlue
-                txtA.Text = hexAlpha
+                txtR.Text = redCode.ToString
+                txtG.Text = greenCode.ToString
+                txtB.Text = blueCode.ToString
+                txtA.Text = alphaCode.ToString
             End If
         End If
     End Sub
@@ -71,13 +66,13 @@ Public Class Form3
     End Sub
 
     'cR
-    Private Sub textBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtR.TextChanged
+    Private Sub txtR_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtR.TextChanged
         Dim i As Integer
         Dim pos As Integer = 0
 
         ' Strips non-digit characters until the whole text parses. Each Remove raises this handler
         ' again before the loop goes on.
-        While Not Integer.TryParse((Me.txtR.Text), i) AndAlso pos < Me.txtR.Text.Length
+        While Not Integer.TryParse(Me.txtR.Text, i) AndAlso pos < Me.txtR.Text.Length
 
             Dim number As Integer
             If Not Integer.TryParse(Me.txtR.Text.Substring(pos, 1), number) Then
@@ -94,16 +89,16 @@ Public Class Form3
         ' again.
         If Me.txtR.Text.Length > 3 Then
 
-            Me.txtR.Text = vct2
+            Me.txtR.Text = lastR
 
         End If
 
-        If Integer.TryParse((Me.txtR.Text), i) = True Then
+        If Integer.TryParse(Me.txtR.Text, i) = True Then
 
             ' A value above 255 or below 0 is no channel value, so it reverts too.
             If Integer.Parse(Me.txtR.Text) > 255 OrElse i < 0 Then
 
-                Me.txtR.Text = vct2
+                Me.txtR.Text = lastR
 
             End If
 
@@ -111,20 +106,20 @@ Public Class Form3
 
         ' Whatever survives becomes the new fallback. Empty text is accepted but leaves the bar
         ' where it was.
-        vct2 = Me.txtR.Text
+        lastR = Me.txtR.Text
 
-        If Integer.TryParse((Me.txtR.Text), i) Then
+        If Integer.TryParse(Me.txtR.Text, i) Then
             HScrollBar1.Value = Integer.Parse(Me.txtR.Text)
         End If
         refreshColorCode()
     End Sub
     'cG
-    Private Sub textBox3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtG.TextChanged
-        ' The same rules as txtR, with vct3 and HScrollBar2.
+    Private Sub txtG_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtG.TextChanged
+        ' The same rules as txtR, with lastG and HScrollBar2.
         Dim i As Integer
         Dim pos As Integer = 0
 
-        While Not Integer.TryParse((Me.txtG.Text), i) AndAlso pos < Me.txtG.Text.Length
+        While Not Integer.TryParse(Me.txtG.Text, i) AndAlso pos < Me.txtG.Text.Length
 
             Dim number As Integer
             If Not Integer.TryParse(Me.txtG.Text.Substring(pos, 1), number) Then
@@ -139,34 +134,34 @@ Public Class Form3
 
         If Me.txtG.Text.Length > 3 Then
 
-            Me.txtG.Text = vct3
+            Me.txtG.Text = lastG
 
         End If
 
-        If Integer.TryParse((Me.txtG.Text), i) = True Then
+        If Integer.TryParse(Me.txtG.Text, i) = True Then
 
             If Integer.Parse(Me.txtG.Text) > 255 OrElse i < 0 Then
 
-                Me.txtG.Text = vct3
+                Me.txtG.Text = lastG
 
             End If
 
         End If
 
-        vct3 = Me.txtG.Text
+        lastG = Me.txtG.Text
 
-        If Integer.TryParse((Me.txtG.Text), i) Then
+        If Integer.TryParse(Me.txtG.Text, i) Then
             HScrollBar2.Value = Integer.Parse(Me.txtG.Text)
         End If
         refreshColorCode()
     End Sub
     'cB
-    Private Sub textBox4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtB.TextChanged
-        ' The same rules as txtR, with vct4 and HScrollBar3.
+    Private Sub txtB_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtB.TextChanged
+        ' The same rules as txtR, with lastB and HScrollBar3.
         Dim i As Integer
         Dim pos As Integer = 0
 
-        While Not Integer.TryParse((Me.txtB.Text), i) AndAlso pos < Me.txtB.Text.Length
+        While Not Integer.TryParse(Me.txtB.Text, i) AndAlso pos < Me.txtB.Text.Length
 
             Dim number As Integer
             If Not Integer.TryParse(Me.txtB.Text.Substring(pos, 1), number) Then
@@ -181,34 +176,34 @@ Public Class Form3
 
         If Me.txtB.Text.Length > 3 Then
 
-            Me.txtB.Text = vct4
+            Me.txtB.Text = lastB
 
         End If
 
-        If Integer.TryParse((Me.txtB.Text), i) = True Then
+        If Integer.TryParse(Me.txtB.Text, i) = True Then
 
             If Integer.Parse(Me.txtB.Text) > 255 OrElse i < 0 Then
 
-                Me.txtB.Text = vct4
+                Me.txtB.Text = lastB
 
             End If
 
         End If
 
-        vct4 = Me.txtB.Text
+        lastB = Me.txtB.Text
 
-        If Integer.TryParse((Me.txtB.Text), i) Then
+        If Integer.TryParse(Me.txtB.Text, i) Then
             HScrollBar3.Value = Integer.Parse(Me.txtB.Text)
         End If
         refreshColorCode()
     End Sub
     'cA
-    Private Sub textBox5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtA.TextChanged
-        ' The same rules as txtR, with vct5 and HScrollBar4.
+    Private Sub txtA_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtA.TextChanged
+        ' The same rules as txtR, with lastA and HScrollBar4.
         Dim i As Integer
         Dim pos As Integer = 0
 
-        While Not Integer.TryParse((Me.txtA.Text), i) AndAlso pos < Me.txtA.Text.Length
+        While Not Integer.TryParse(Me.txtA.Text, i) AndAlso pos < Me.txtA.Text.Length
 
             Dim number As Integer
             If Not Integer.TryParse(Me.txtA.Text.Substring(pos, 1), number) Then
@@ -223,23 +218,23 @@ Public Class Form3
 
         If Me.txtA.Text.Length > 3 Then
 
-            Me.txtA.Text = vct5
+            Me.txtA.Text = lastA
 
         End If
 
-        If Integer.TryParse((Me.txtA.Text), i) = True Then
+        If Integer.TryParse(Me.txtA.Text, i) = True Then
 
             If Integer.Parse(Me.txtA.Text) > 255 OrElse i < 0 Then
 
-                Me.txtA.Text = vct5
+                Me.txtA.Text = lastA
 
             End If
 
         End If
 
-        vct5 = Me.txtA.Text
+        lastA = Me.txtA.Text
 
-        If Integer.TryParse((Me.txtA.Text), i) Then
+        If Integer.TryParse(Me.txtA.Text, i) Then
             HScrollBar4.Value = Integer.Parse(Me.txtA.Text)
         End If
         refreshColorCode()
