@@ -12,37 +12,37 @@ Public Class Form1
         If cCMD.Text = "" Then
             MsgBox("Please Enter Command!", MsgBoxStyle.Exclamation, "")
         Else
-            Dim MyClSend As String
+            Dim strCmd As String
 
             ' Opening line of the generated handler. The slash is added here, which is why the
             ' label and tooltip ask for the command without "/". The third argument true makes
             ' strcmp ignore case, and a result of 0 means a match. For "lock" the line reads
             ' if(strcmp(cmd, "/lock", true) == 0) followed by a tab.
-            MyClSend = "if(strcmp(cmd, " & Chr(34) & "/" & cCMD.Text & _
+            strCmd = "if(strcmp(cmd, " & Chr(34) & "/" & cCMD.Text & _
                 Chr(34) & ", true) == 0)" & vbTab & vbNewLine
 
             ' From here on, every optional block starts with vbNewLine and ends without one.
             ' Blocks can be added or reordered without doubling or losing line breaks, as long as
             ' new blocks follow the same rule.
-            MyClSend = MyClSend & "{"
+            strCmd = strCmd & "{"
 
             ' This block is added first so the generated code returns before any of the later
             ' actions run for a non-admin. "// Message" is left as a line for the scripter to fill
             ' in.
             If aCheck.Checked Then
-                MyClSend = MyClSend & vbNewLine & "if(!IsPlayerAdmin(playerid))" & vbNewLine
-                MyClSend = MyClSend & "{" + vbNewLine + "// Message" + vbNewLine + "return 1;" + vbNewLine + "}"
+                strCmd = strCmd & vbNewLine & "if(!IsPlayerAdmin(playerid))" & vbNewLine
+                strCmd = strCmd & "{" + vbNewLine + "// Message" + vbNewLine + "return 1;" + vbNewLine + "}"
             End If
             ' VTTRUE offers 0 and 1, but the ComboBox is editable. Whatever text it holds is
             ' pasted in as typed, so an empty box gives SetPlayerVirtualWorld(playerid,);.
             If vCheck.Checked Then
-                MyClSend = MyClSend & vbNewLine & "SetPlayerVirtualWorld(playerid," & VTTRUE.Text & ");"
+                strCmd = strCmd & vbNewLine & "SetPlayerVirtualWorld(playerid," & VTTRUE.Text & ");"
             End If
 
             ' pCheck and cCheck both read pLocation and are kept mutually exclusive by the
             ' CheckedChanged handlers below. At most one of these two blocks is emitted.
             If pCheck.Checked Then
-                MyClSend = MyClSend & vbNewLine & "SetPlayerPos(playerid," & pLocation.Text & ");"
+                strCmd = strCmd & vbNewLine & "SetPlayerPos(playerid," & pLocation.Text & ");"
             End If
 
             ' This is the vehicle-aware variant of the position block. The literal 2 is the player
@@ -52,37 +52,37 @@ Public Class Form1
             If cCheck.Checked Then
                 ' mycar is declared inside the command body. This block is the only one that
                 ' declares it, so it appears at most once per handler.
-                MyClSend = MyClSend & vbNewLine & "new mycar = GetPlayerVehicleID(playerid);" & vbNewLine
-                MyClSend = MyClSend & "if (GetPlayerState(playerid) == 2)" & vbNewLine
-                MyClSend = MyClSend & "{" & vbNewLine
-                MyClSend = MyClSend & "SetVehiclePos(mycar," & pLocation.Text & ");" & vbNewLine
+                strCmd = strCmd & vbNewLine & "new mycar = GetPlayerVehicleID(playerid);" & vbNewLine
+                strCmd = strCmd & "if (GetPlayerState(playerid) == 2)" & vbNewLine
+                strCmd = strCmd & "{" & vbNewLine
+                strCmd = strCmd & "SetVehiclePos(mycar," & pLocation.Text & ");" & vbNewLine
                 ' The player is put back into the driver seat (seat 0) of the vehicle that was
                 ' just moved.
-                MyClSend = MyClSend & "PutPlayerInVehicle(playerid,mycar,0);" & vbNewLine
-                MyClSend = MyClSend & "}" & vbNewLine
-                MyClSend = MyClSend & "else" & vbNewLine
-                MyClSend = MyClSend & "{" & vbNewLine
-                MyClSend = MyClSend & "SetPlayerPos(playerid," & pLocation.Text & ");" & vbNewLine
+                strCmd = strCmd & "PutPlayerInVehicle(playerid,mycar,0);" & vbNewLine
+                strCmd = strCmd & "}" & vbNewLine
+                strCmd = strCmd & "else" & vbNewLine
+                strCmd = strCmd & "{" & vbNewLine
+                strCmd = strCmd & "SetPlayerPos(playerid," & pLocation.Text & ");" & vbNewLine
                 ' No trailing newline here, to match the rule that the next block supplies its own
                 ' leading break.
-                MyClSend = MyClSend & "}"
+                strCmd = strCmd & "}"
             End If
 
             If wCheck.Checked Then
                 ' wID is expected to hold "ID,Ammo", so both arguments come from one field. For
                 ' example, "37, 999" gives GivePlayerWeapon(playerid,37, 999);.
-                MyClSend = MyClSend & vbNewLine & "GivePlayerWeapon(playerid," & wID.Text & ");"
+                strCmd = strCmd & vbNewLine & "GivePlayerWeapon(playerid," & wID.Text & ");"
             End If
 
             If incarCheck.Checked Then
                 ' carDef may be a vehicle number or a name defined in the script, and is inserted
                 ' unchanged. Seat 0 is the driver seat.
-                MyClSend = MyClSend & vbNewLine & "PutPlayerInVehicle(playerid," & carDef.Text & ",0);"
+                strCmd = strCmd & vbNewLine & "PutPlayerInVehicle(playerid," & carDef.Text & ",0);"
             End If
 
             ' iID takes an interior number from the list opened by the "i" button (iInfo).
             If intCheck.Checked Then
-                MyClSend = MyClSend & vbNewLine & "SetPlayerInterior(playerid," & iID.Text & ");"
+                strCmd = strCmd & vbNewLine & "SetPlayerInterior(playerid," & iID.Text & ");"
             End If
 
             ' The colour comes from the default instance of Form3. It holds whatever was last left
@@ -90,14 +90,14 @@ Public Class Form1
             ' double quotes as typed, so any quote or backslash inside it goes into the generated
             ' source unchanged.
             If sCheck.Checked Then
-                MyClSend = MyClSend & vbNewLine & "SendClientMessage(playerid," & Form3.txtColorCode.Text & "," & _
+                strCmd = strCmd & vbNewLine & "SendClientMessage(playerid," & Form3.txtColorCode.Text & "," & _
                     Chr(34) & sMessage.Text & Chr(34) & ");"
             End If
 
             ' TextBox1 is replaced, not appended to, on every click. With only aCheck ticked and
             ' "lock" as the command, the result is the strcmp line, "{", the admin block, "return
             ' 1;" and "}".
-            TextBox1.Text = MyClSend & vbNewLine & "return 1;" + vbNewLine + "}"
+            TextBox1.Text = strCmd & vbNewLine & "return 1;" + vbNewLine + "}"
         End If
     End Sub
     ''' <summary>
