@@ -96,7 +96,7 @@ Public Class Form3
         If Integer.TryParse(Me.txtR.Text, i) = True Then
 
             ' A value above 255 or below 0 is no channel value, so it reverts too.
-            If Integer.Parse(Me.txtR.Text) > 255 OrElse i < 0 Then
+            If i > 255 OrElse i < 0 Then
 
                 Me.txtR.Text = lastR
 
@@ -140,7 +140,7 @@ Public Class Form3
 
         If Integer.TryParse(Me.txtG.Text, i) = True Then
 
-            If Integer.Parse(Me.txtG.Text) > 255 OrElse i < 0 Then
+            If i > 255 OrElse i < 0 Then
 
                 Me.txtG.Text = lastG
 
@@ -182,7 +182,7 @@ Public Class Form3
 
         If Integer.TryParse(Me.txtB.Text, i) = True Then
 
-            If Integer.Parse(Me.txtB.Text) > 255 OrElse i < 0 Then
+            If i > 255 OrElse i < 0 Then
 
                 Me.txtB.Text = lastB
 
@@ -224,7 +224,7 @@ Public Class Form3
 
         If Integer.TryParse(Me.txtA.Text, i) = True Then
 
-            If Integer.Parse(Me.txtA.Text) > 255 OrElse i < 0 Then
+            If i > 255 OrElse i < 0 Then
 
                 Me.txtA.Text = lastA
 
